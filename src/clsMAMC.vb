@@ -212,6 +212,29 @@ Public Class clsMAMC
 
     End Sub
 
+    ''' <summary>
+    ''' Writes the command, ended by a carriage return, to the device and logs it in the status list
+    ''' with PASS or FAIL. When readResponse is True, what the device sent back goes to the status
+    ''' strip.
+    ''' </summary>
+    Public Sub SendMAMCCommand(ByVal command As String, ByVal readResponse As Boolean)
+        Try
+            CommandBuffer = System.Text.Encoding.ASCII.GetBytes(command + vbCr)
+            Me.Write_USB_Device(CommandBuffer)
+            clsFrmMain.DelegateUpdateStatusListBox(0, command)
+            If FT_Status = 0 Then
+                clsFrmMain.DelegateUpdateStatusListBox(1, "PASS")
+            Else
+                clsFrmMain.DelegateUpdateStatusListBox(1, "FAIL")
+            End If
+            If readResponse Then
+                clsFrmMain.DelegateUpdateStatusStripLabel(Me.Read_USB_Device().Trim())
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message + vbCrLf + ex.StackTrace)
+        End Try
+    End Sub
+
     Public Sub SetStepDirEnablePolarities(ByVal motorSelect As Integer, ByVal stepPolarity As Integer, _
                                             ByVal dirPolarity As Integer, ByVal enablePolarity As Integer)
 

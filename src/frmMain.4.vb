@@ -717,4 +717,16 @@ Partial Public Class frmMain
 
 	End Sub
 
+	Public Sub UpdateStatusStripLabel(ByVal objData As Object)
+
+		Try
+
+			statusStripLabel.Text = CStr(objData)
+
+		Catch Ex As Exception
+			MsgBox(Ex.Message & vbNewLine & Ex.StackTrace)
+		End Try
+
+	End Sub
+
 End Class

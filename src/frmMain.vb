@@ -145,6 +145,14 @@ Partial Public Class frmMain
     ''' </summary>
     Private dblMotorSpeedLimits() As Double = {100.0, 200.0, 400.0, 800.0, 1600.0, 3200.0, 6400.0, 12800.0}
 
+    ''' <summary>
+    ''' The modes of ConnectUSB.
+    ''' </summary>
+    Private Enum enumDeviceConnectionStatus
+        Disconnect = 0
+        Connect = 1
+    End Enum
+
 #End Region 'Variables
 
     ''' <summary>
