@@ -12,11 +12,11 @@ Public Class clsMAMC
     Public CommandBuffer() As Byte
     ''' <summary>
     ''' Rounds to exactly four decimal places, so 0.00004 becomes "0.0000" and 12.34567 becomes
-    ''' "12.3457". Format follows the current culture, so the decimal separator may be a comma.
+    ''' "12.3457". The decimal separator is always ".", whatever the current culture.
     ''' </summary>
     Private Function FormatLength(ByVal data As Double)
         Try
-            Return Format(data, "0.0000")
+            Return data.ToString("0.0000", System.Globalization.CultureInfo.InvariantCulture)
 
         Catch ex As Exception
             MsgBox(ex.Message + vbCrLf + ex.StackTrace)

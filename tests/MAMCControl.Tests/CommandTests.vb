@@ -74,15 +74,22 @@ Public Class CommandTests
 
     <Fact>
     Public Sub MotorVelocitiesSendEachMotorsSpeedLimit()
-        Using f As frmMain = OpenForm("MAMC_0")
-            f.cboMotor0Velocity.SelectedItem = "4"
-            f.cboMotor6Velocity.SelectedItem = "8 - Fastest"
-            Click(f.btnSetMotorVelocities)
-            Dim rest As String = ".0000 0.3125 0.2500 0.0750 0.1000 10.0000 0.0750"
-            Assert.Equal(Passed("Mn 0 2000.0000 800" & rest, "Mn 1 2000.0000 100" & rest, "Mn 2 2000.0000 100" & rest,
-                                "Mn 3 2000.0000 100" & rest, "Mn 4 2000.0000 100" & rest, "Mn 5 2000.0000 100" & rest,
-                                "Mn 6 2000.0000 12800" & rest), Lines(f))
-        End Using
+        Dim culture As Globalization.CultureInfo = Globalization.CultureInfo.CurrentCulture
+        ' Where the culture's decimal separator is a comma, the fields still reach the device with a ".".
+        Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Using f As frmMain = OpenForm("MAMC_0")
+                f.cboMotor0Velocity.SelectedItem = "4"
+                f.cboMotor6Velocity.SelectedItem = "8 - Fastest"
+                Click(f.btnSetMotorVelocities)
+                Dim rest As String = ".0000 0.3125 0.2500 0.0750 0.1000 10.0000 0.0750"
+                Assert.Equal(Passed("Mn 0 2000.0000 800" & rest, "Mn 1 2000.0000 100" & rest, "Mn 2 2000.0000 100" & rest,
+                                    "Mn 3 2000.0000 100" & rest, "Mn 4 2000.0000 100" & rest, "Mn 5 2000.0000 100" & rest,
+                                    "Mn 6 2000.0000 12800" & rest), Lines(f))
+            End Using
+        Finally
+            Globalization.CultureInfo.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
