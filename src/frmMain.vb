@@ -2,6 +2,8 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
+#Region " Windows Form Designer generated code "
+
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
@@ -125,6 +127,8 @@ Partial Public Class frmMain
     Friend WithEvents btnMotor1Relative As dragonGB.dragonGB
     Friend WithEvents btnMotor1Absolute As dragonGB.dragonGB
     Friend WithEvents cboConnectionMethod As System.Windows.Forms.ComboBox
+
+#End Region
 
 #Region "Variables"
 
