@@ -83,14 +83,14 @@ Partial Class frmMain
         Me.txtMotor2Name = New System.Windows.Forms.TextBox()
         Me.txtMotor1Name = New System.Windows.Forms.TextBox()
         Me.txtMotor0Name = New System.Windows.Forms.TextBox()
-        Me.lblMotor7Name = New dragonGL.dragonGL()
+        Me.lblMotor6Name = New dragonGL.dragonGL()
         Me.btnSetMotorNames = New dragonGB.dragonGB()
         Me.lblMotor0Name = New dragonGL.dragonGL()
         Me.lblMotor1Name = New dragonGL.dragonGL()
         Me.lblMotor2Name = New dragonGL.dragonGL()
         Me.lblMotor3Name = New dragonGL.dragonGL()
         Me.lblMotor4Name = New dragonGL.dragonGL()
-        Me.lblMotor6Name = New dragonGL.dragonGL()
+        Me.lblMotor5Name = New dragonGL.dragonGL()
         Me.grpMotionControl = New System.Windows.Forms.GroupBox()
         Me.btnMotor6Relative = New dragonGB.dragonGB()
         Me.btnMotor6Absolute = New dragonGB.dragonGB()
@@ -950,14 +950,14 @@ Partial Class frmMain
         Me.grpMotorNames.Controls.Add(Me.txtMotor2Name)
         Me.grpMotorNames.Controls.Add(Me.txtMotor1Name)
         Me.grpMotorNames.Controls.Add(Me.txtMotor0Name)
-        Me.grpMotorNames.Controls.Add(Me.lblMotor7Name)
+        Me.grpMotorNames.Controls.Add(Me.lblMotor6Name)
         Me.grpMotorNames.Controls.Add(Me.btnSetMotorNames)
         Me.grpMotorNames.Controls.Add(Me.lblMotor0Name)
         Me.grpMotorNames.Controls.Add(Me.lblMotor1Name)
         Me.grpMotorNames.Controls.Add(Me.lblMotor2Name)
         Me.grpMotorNames.Controls.Add(Me.lblMotor3Name)
         Me.grpMotorNames.Controls.Add(Me.lblMotor4Name)
-        Me.grpMotorNames.Controls.Add(Me.lblMotor6Name)
+        Me.grpMotorNames.Controls.Add(Me.lblMotor5Name)
         Me.grpMotorNames.Location = New System.Drawing.Point(1, 680)
         Me.grpMotorNames.Name = "grpMotorNames"
         Me.grpMotorNames.Size = New System.Drawing.Size(820, 100)
@@ -1021,17 +1021,17 @@ Partial Class frmMain
         Me.txtMotor0Name.TabIndex = 382
         Me.txtMotor0Name.Text = "motor 0"
         '
-        'lblMotor7Name
+        'lblMotor6Name
         '
-        Me.lblMotor7Name.LabelFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.lblMotor7Name.LabelGradientColor1 = System.Drawing.Color.FromArgb(CType(CType(183, Byte), Integer), CType(CType(178, Byte), Integer), CType(CType(227, Byte), Integer))
-        Me.lblMotor7Name.LabelGradientColor2 = System.Drawing.Color.White
-        Me.lblMotor7Name.LabelText = "Motor 6"
-        Me.lblMotor7Name.LabelTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
-        Me.lblMotor7Name.Location = New System.Drawing.Point(702, 19)
-        Me.lblMotor7Name.Name = "lblMotor7Name"
-        Me.lblMotor7Name.Size = New System.Drawing.Size(110, 20)
-        Me.lblMotor7Name.TabIndex = 381
+        Me.lblMotor6Name.LabelFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.lblMotor6Name.LabelGradientColor1 = System.Drawing.Color.FromArgb(CType(CType(183, Byte), Integer), CType(CType(178, Byte), Integer), CType(CType(227, Byte), Integer))
+        Me.lblMotor6Name.LabelGradientColor2 = System.Drawing.Color.White
+        Me.lblMotor6Name.LabelText = "Motor 6"
+        Me.lblMotor6Name.LabelTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblMotor6Name.Location = New System.Drawing.Point(702, 19)
+        Me.lblMotor6Name.Name = "lblMotor6Name"
+        Me.lblMotor6Name.Size = New System.Drawing.Size(110, 20)
+        Me.lblMotor6Name.TabIndex = 381
         '
         'btnSetMotorNames
         '
@@ -1109,17 +1109,17 @@ Partial Class frmMain
         Me.lblMotor4Name.Size = New System.Drawing.Size(110, 20)
         Me.lblMotor4Name.TabIndex = 377
         '
-        'lblMotor6Name
+        'lblMotor5Name
         '
-        Me.lblMotor6Name.LabelFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.lblMotor6Name.LabelGradientColor1 = System.Drawing.Color.FromArgb(CType(CType(183, Byte), Integer), CType(CType(178, Byte), Integer), CType(CType(227, Byte), Integer))
-        Me.lblMotor6Name.LabelGradientColor2 = System.Drawing.Color.White
-        Me.lblMotor6Name.LabelText = "Motor 5"
-        Me.lblMotor6Name.LabelTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
-        Me.lblMotor6Name.Location = New System.Drawing.Point(586, 19)
-        Me.lblMotor6Name.Name = "lblMotor6Name"
-        Me.lblMotor6Name.Size = New System.Drawing.Size(110, 20)
-        Me.lblMotor6Name.TabIndex = 379
+        Me.lblMotor5Name.LabelFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.lblMotor5Name.LabelGradientColor1 = System.Drawing.Color.FromArgb(CType(CType(183, Byte), Integer), CType(CType(178, Byte), Integer), CType(CType(227, Byte), Integer))
+        Me.lblMotor5Name.LabelGradientColor2 = System.Drawing.Color.White
+        Me.lblMotor5Name.LabelText = "Motor 5"
+        Me.lblMotor5Name.LabelTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblMotor5Name.Location = New System.Drawing.Point(586, 19)
+        Me.lblMotor5Name.Name = "lblMotor5Name"
+        Me.lblMotor5Name.Size = New System.Drawing.Size(110, 20)
+        Me.lblMotor5Name.TabIndex = 379
         '
         'grpMotionControl
         '

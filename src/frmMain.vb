@@ -82,14 +82,14 @@ Partial Public Class frmMain
     Friend WithEvents lblZJoystickAxisPolarity As dragonGL.dragonGL
     Friend WithEvents cboZJoystickAxisPolarity As System.Windows.Forms.ComboBox
     Friend WithEvents grpMotorNames As System.Windows.Forms.GroupBox
-    Friend WithEvents lblMotor7Name As dragonGL.dragonGL
+    Friend WithEvents lblMotor6Name As dragonGL.dragonGL
     Friend WithEvents btnSetMotorNames As dragonGB.dragonGB
     Friend WithEvents lblMotor0Name As dragonGL.dragonGL
     Friend WithEvents lblMotor1Name As dragonGL.dragonGL
     Friend WithEvents lblMotor2Name As dragonGL.dragonGL
     Friend WithEvents lblMotor3Name As dragonGL.dragonGL
     Friend WithEvents lblMotor4Name As dragonGL.dragonGL
-    Friend WithEvents lblMotor6Name As dragonGL.dragonGL
+    Friend WithEvents lblMotor5Name As dragonGL.dragonGL
     Friend WithEvents txtMotor6Name As System.Windows.Forms.TextBox
     Friend WithEvents txtMotor5Name As System.Windows.Forms.TextBox
     Friend WithEvents txtMotor4Name As System.Windows.Forms.TextBox
