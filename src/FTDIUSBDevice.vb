@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Owns the FTDI D2XX device of the USB link. Every call stores the driver's status in FT_Status,
-''' where 0 (FT_OK) means success.
+''' where FT_OK means success.
 ''' </summary>
 Public Class FTDIUSBDevice
 
@@ -44,7 +44,7 @@ Public Class FTDIUSBDevice
         Dim bytesRead As UInteger
         FT_Status = ftdiDevice.GetRxBytesAvailable(bytesAvailable)
         Dim data(CInt(bytesAvailable) - 1) As Byte
-        If FT_Status = 0 Then FT_Status = ftdiDevice.Read(data, bytesAvailable, bytesRead)
+        If FT_Status = FTD2XX_NET.FTDI.FT_STATUS.FT_OK Then FT_Status = ftdiDevice.Read(data, bytesAvailable, bytesRead)
         Return System.Text.Encoding.ASCII.GetString(data, 0, CInt(bytesRead))
     End Function
 

@@ -193,10 +193,10 @@ Public Class clsMAMC
         Try
             Dim strCommandBuffer As String
 
-            ' This literal is the same code as Cmd.SetMotorPerformance. Each field is
-            ' space-separated with four decimals. For example, motor 2 with acceleration 1.5 and
-            ' speed limit 10 starts "Mn 2 1.5000 10.0000", followed by six more fields.
-            strCommandBuffer = "Mn " + CStr(motorSelect) + " " _
+            ' Each field is space-separated with four decimals. For example, motor 2 with
+            ' acceleration 1.5 and speed limit 10 starts "Mn 2 1.5000 10.0000", followed by six
+            ' more fields.
+            strCommandBuffer = Cmd.SetMotorPerformance + " " + CStr(motorSelect) + " " _
             & Me.FormatLength(acceleration) & " " _
             & Me.FormatLength(speedLimit) & " " _
             & Me.FormatLength(encoderTicksPerMicroStep) & " " _
@@ -222,7 +222,7 @@ Public Class clsMAMC
             CommandBuffer = System.Text.Encoding.ASCII.GetBytes(command + vbCr)
             Me.Write_USB_Device(CommandBuffer)
             clsFrmMain.DelegateUpdateStatusListBox(0, command)
-            If FT_Status = 0 Then
+            If FT_Status = FTD2XX_NET.FTDI.FT_STATUS.FT_OK Then
                 clsFrmMain.DelegateUpdateStatusListBox(1, "PASS")
             Else
                 clsFrmMain.DelegateUpdateStatusListBox(1, "FAIL")

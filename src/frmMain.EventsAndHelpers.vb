@@ -238,7 +238,7 @@ Partial Public Class frmMain
 		Try
 
 			' dispose of any connection existing
-			Me.ConnectUSB(0)
+			Me.ConnectUSB(enumDeviceConnectionStatus.Disconnect)
 
 		Catch Ex As Exception
 			MsgBox(Ex.Message & vbNewLine & Ex.StackTrace)
@@ -594,13 +594,12 @@ Partial Public Class frmMain
 
 			Select Case mode
 				
-				'Disconnect
-				Case Is = 0
+				Case enumDeviceConnectionStatus.Disconnect
 					
 					clsMC.Close_USB_Device()
 					UpdateStatusListBox(0, "Disconnect")
-					' A status of 0 is taken as success; every other value counts as FAIL.
-					If clsMC.FT_Status = 0 Then
+					' FT_OK is taken as success; every other status counts as FAIL.
+					If clsMC.FT_Status = FTD2XX_NET.FTDI.FT_STATUS.FT_OK Then
 						UpdateStatusListBox(1, "PASS")
 						intStatus = 0
 						' The button text and color change only on a clean close.
@@ -611,8 +610,7 @@ Partial Public Class frmMain
 						intStatus = 1
 					End If
 
-				'Connect
-				Case Is = 1
+				Case enumDeviceConnectionStatus.Connect
 					
 					' Entries 0 to 3 open the device whose index equals the entry's position.
 					' Entry 4 opens by the entry's own text as the description. Any other index
@@ -626,7 +624,7 @@ Partial Public Class frmMain
 					' The log line is added after the open call, so the PASS or FAIL below pads
 					' this new entry.
 					UpdateStatusListBox(0, "Connect")
-					If clsMC.FT_Status = 0 Then
+					If clsMC.FT_Status = FTD2XX_NET.FTDI.FT_STATUS.FT_OK Then
 						UpdateStatusListBox(1, "PASS")
 						intStatus = 0
 						' The button text and color change only on a clean open.
@@ -640,7 +638,7 @@ Partial Public Class frmMain
 					'Reset.
          clsMC.Reset_USB_Device()
 					UpdateStatusListBox(0, "Reset")
-					If clsMC.FT_Status = 0 Then
+					If clsMC.FT_Status = FTD2XX_NET.FTDI.FT_STATUS.FT_OK Then
 						UpdateStatusListBox(1, "PASS")
 					Else
 						UpdateStatusListBox(1, "FAIL")
@@ -649,7 +647,7 @@ Partial Public Class frmMain
 					'Input buffer purge
 					clsMC.Purge_USB_Device_In()
 					UpdateStatusListBox(0, "Input purge")
-					If clsMC.FT_Status = 0 Then
+					If clsMC.FT_Status = FTD2XX_NET.FTDI.FT_STATUS.FT_OK Then
 						UpdateStatusListBox(1, "PASS")
 					Else
 						UpdateStatusListBox(1, "FAIL")
@@ -658,7 +656,7 @@ Partial Public Class frmMain
 					'Output buffer purge
 					clsMC.Purge_USB_Device_Out()
 					UpdateStatusListBox(0, "Output purge")
-					If clsMC.FT_Status = 0 Then
+					If clsMC.FT_Status = FTD2XX_NET.FTDI.FT_STATUS.FT_OK Then
 						UpdateStatusListBox(1, "PASS")
 					Else
 						UpdateStatusListBox(1, "FAIL")
