@@ -1,5 +1,3 @@
-Imports dragonGL.dragonGL
-
 ''' <summary>
 ''' Every public command method builds "code arg1 arg2 ..." from a Cmd constant and sends it.
 ''' Exceptions are shown in a message box and never reach the caller.

@@ -1,6 +1,3 @@
-Imports dragonGB
-
-
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,3 @@
-Imports dragonHSB.dragonHSB
-Imports dragonGB.dragonGB
-Imports System.ComponentModel
-
 Partial Public Class frmMain
 	Inherits System.Windows.Forms.Form
 
@@ -676,7 +672,6 @@ Partial Public Class frmMain
 
 		Try
 			Dim strItem As String
-			Dim intItemCount As Integer
 			Dim intPad As Integer
 
 			' Any mode other than 0 or 1 changes nothing and only repaints.
@@ -694,8 +689,7 @@ Partial Public Class frmMain
 
 					' SelectedItem is Nothing when no entry is selected, which throws here and is
 					' reported by the handler below.
-					strItem = CStr(lstStatus.SelectedItem.ToString)
-					intItemCount = lstStatus.SelectedItem.ToString.Length
+					strItem = lstStatus.SelectedItem.ToString
      intPad = 87
 					' Writes the selected item's text back into the last entry, so this relies on
 					' mode 0 having just selected the last item. Example: "Connect" is 7
