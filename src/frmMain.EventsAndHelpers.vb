@@ -10,15 +10,15 @@ Partial Public Class frmMain
 		Try
 
 
-			      ' Entry N passes motor N - 1, so the first entry passes -1. Control numbers 0 to
-			      ' 2 are the X, Y and Z knobs, 3 to 5 the joystick axes. If one call throws, the
-			      ' links before it have already been sent.
-			      clsMC.LinkControlToMotor(0, cboXEncoderKnobLink.SelectedIndex - 1)
-			      clsMC.LinkControlToMotor(1, cboYEncoderKnobLink.SelectedIndex - 1)
-			      clsMC.LinkControlToMotor(2, cboZEncoderKnobLink.SelectedIndex - 1)
-			      clsMC.LinkControlToMotor(3, cboXJoystickAxisLink.SelectedIndex - 1)
-			      clsMC.LinkControlToMotor(4, cboYJoystickAxisLink.SelectedIndex - 1)
-			      clsMC.LinkControlToMotor(5, cboZJoystickAxisLink.SelectedIndex - 1)
+			' Entry N passes motor N - 1, so the first entry passes -1. Control numbers 0 to
+			' 2 are the X, Y and Z knobs, 3 to 5 the joystick axes. If one call throws, the
+			' links before it have already been sent.
+			clsMC.LinkControlToMotor(0, cboXEncoderKnobLink.SelectedIndex - 1)
+			clsMC.LinkControlToMotor(1, cboYEncoderKnobLink.SelectedIndex - 1)
+			clsMC.LinkControlToMotor(2, cboZEncoderKnobLink.SelectedIndex - 1)
+			clsMC.LinkControlToMotor(3, cboXJoystickAxisLink.SelectedIndex - 1)
+			clsMC.LinkControlToMotor(4, cboYJoystickAxisLink.SelectedIndex - 1)
+			clsMC.LinkControlToMotor(5, cboZJoystickAxisLink.SelectedIndex - 1)
 		Catch Ex As Exception
 			MsgBox(Ex.Message & vbNewLine & Ex.StackTrace)
 		End Try
@@ -40,13 +40,13 @@ Partial Public Class frmMain
 			bytPolarity(5) = 0
 			bytPolarity(6) = 0
 			bytPolarity(7) = 0
-   ' Only entry 1 sets the bit; every other index, including -1, leaves it clear.
-   If cboXEncoderKnobPolarity.SelectedIndex = 1 Then bytPolarity(0) = 1
-   If cboYEncoderKnobPolarity.SelectedIndex = 1 Then bytPolarity(1) = 2
-   If cboZEncoderKnobPolarity.SelectedIndex = 1 Then bytPolarity(2) = 4
-   If cboXJoystickAxisPolarity.SelectedIndex = 1 Then bytPolarity(3) = 8
-   If cboYJoystickAxisPolarity.SelectedIndex = 1 Then bytPolarity(4) = 16
-   If cboZJoystickAxisPolarity.SelectedIndex = 1 Then bytPolarity(5) = 32
+			' Only entry 1 sets the bit; every other index, including -1, leaves it clear.
+			If cboXEncoderKnobPolarity.SelectedIndex = 1 Then bytPolarity(0) = 1
+			If cboYEncoderKnobPolarity.SelectedIndex = 1 Then bytPolarity(1) = 2
+			If cboZEncoderKnobPolarity.SelectedIndex = 1 Then bytPolarity(2) = 4
+			If cboXJoystickAxisPolarity.SelectedIndex = 1 Then bytPolarity(3) = 8
+			If cboYJoystickAxisPolarity.SelectedIndex = 1 Then bytPolarity(4) = 16
+			If cboZJoystickAxisPolarity.SelectedIndex = 1 Then bytPolarity(5) = 32
 			clsMC.SetControllerPolarities(bytPolarity(0) Or bytPolarity(1) Or bytPolarity(2) Or bytPolarity(3) Or bytPolarity(4) Or bytPolarity(5))
 		Catch Ex As Exception
 			MsgBox(Ex.Message & vbNewLine & Ex.StackTrace)
@@ -71,25 +71,25 @@ Partial Public Class frmMain
 	Private Sub btnSetMotorVelocities_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetMotorVelocities.Click
 
 		Try
-      ' All seven motors get these same values; only the speed limit differs per motor.
-      Dim dblMotorAccelerationMax As Double = 2000.0
-      Dim dblMotorDecelerationMax As Double = 2000.0
-      Dim dblMotorPositionResolutionAbsolute As Double = 0.3125
-      Dim dblMotorPositionResolutionRelative As Double = 0.25
-      Dim dblMotorPositionSlowZone As Double = 0.075
-      Dim dblMotorAccelerationSlowZone As Double = 0.1
-      Dim dblMotorDecelerationSlowZone As Double = 10.0
-      Dim dblMotorTransverseSeparation As Double = 0.075
+			' All seven motors get these same values; only the speed limit differs per motor.
+			Dim dblMotorAccelerationMax As Double = 2000.0
+			Dim dblMotorDecelerationMax As Double = 2000.0
+			Dim dblMotorPositionResolutionAbsolute As Double = 0.3125
+			Dim dblMotorPositionResolutionRelative As Double = 0.25
+			Dim dblMotorPositionSlowZone As Double = 0.075
+			Dim dblMotorAccelerationSlowZone As Double = 0.1
+			Dim dblMotorDecelerationSlowZone As Double = 10.0
+			Dim dblMotorTransverseSeparation As Double = 0.075
 
 			' An index with no matching element in dblMotorSpeedLimits throws before that motor's
 			' call, leaving the earlier motors already updated.
 			clsMC.SetMotorPerformance(0, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor0Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
-      clsMC.SetMotorPerformance(1, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor1Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
-      clsMC.SetMotorPerformance(2, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor2Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
-      clsMC.SetMotorPerformance(3, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor3Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
-      clsMC.SetMotorPerformance(4, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor4Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
-      clsMC.SetMotorPerformance(5, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor5Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
-      clsMC.SetMotorPerformance(6, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor6Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
+			clsMC.SetMotorPerformance(1, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor1Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
+			clsMC.SetMotorPerformance(2, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor2Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
+			clsMC.SetMotorPerformance(3, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor3Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
+			clsMC.SetMotorPerformance(4, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor4Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
+			clsMC.SetMotorPerformance(5, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor5Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
+			clsMC.SetMotorPerformance(6, dblMotorAccelerationMax, dblMotorSpeedLimits(cboMotor6Velocity.SelectedIndex), dblMotorPositionResolutionAbsolute, dblMotorPositionResolutionRelative, dblMotorPositionSlowZone, dblMotorAccelerationSlowZone, dblMotorDecelerationSlowZone, dblMotorTransverseSeparation)
 		Catch Ex As Exception
 			MsgBox(Ex.Message & vbNewLine & Ex.StackTrace)
 		End Try
@@ -246,9 +246,9 @@ Partial Public Class frmMain
 
 		Try
 
-        ' set strings based on project information inherited from Project-> Properties -> Application -> Information
-        Dim frmInfo As New AssemblyInfo
-        Me.Text = frmInfo.Title
+			' set strings based on project information inherited from Project-> Properties -> Application -> Information
+			Dim frmInfo As New AssemblyInfo
+			Me.Text = frmInfo.Title
 
 			' set combo boxes with first entry selected
 			cboConnectionMethod.SelectedIndex = 0
@@ -544,7 +544,7 @@ Partial Public Class frmMain
 			' susceptible user controls having focus during status update are cboConnectionMethod, txtSerialNumber, cboBaudRate, lstStatus
 
 			' select a mostly benign control to get focus
-         lblStatus.Select()
+			lblStatus.Select()
 
 		Catch Ex As Exception
 			MsgBox(Ex.Message & vbNewLine & Ex.StackTrace)
@@ -559,18 +559,18 @@ Partial Public Class frmMain
 		Try
 			' change background color of toggle button to show active mode
 			Select Case strMode
-     ' The match is case sensitive; any string other than "ON" or "OFF" leaves the colors
-     ' unchanged.
-     Case Is = "ON"
-						' set background gradient color 1 to Color
-						btn.ButtonGradientColor1 = Color.FromArgb(255, 199, 255, 203)
-						' set background gradient color 2 to Color
-						btn.ButtonGradientColor2 = Color.FromArgb(255, 120, 206, 138)
-     Case Is = "OFF"
-         ' set background gradient color 1 to Color
-						btn.ButtonGradientColor1 = buttonGradientColor1
-         ' set background gradient color 2 to Color
-						btn.ButtonGradientColor2 = buttonGradientColor2
+				' The match is case sensitive; any string other than "ON" or "OFF" leaves the colors
+				' unchanged.
+				Case Is = "ON"
+					' set background gradient color 1 to Color
+					btn.ButtonGradientColor1 = Color.FromArgb(255, 199, 255, 203)
+					' set background gradient color 2 to Color
+					btn.ButtonGradientColor2 = Color.FromArgb(255, 120, 206, 138)
+				Case Is = "OFF"
+					' set background gradient color 1 to Color
+					btn.ButtonGradientColor1 = buttonGradientColor1
+					' set background gradient color 2 to Color
+					btn.ButtonGradientColor2 = buttonGradientColor2
 			End Select
 		Catch Ex As Exception
 			MsgBox(Ex.Message & vbNewLine & Ex.StackTrace & vbNewLine & "Case Is = " & strMode)
@@ -614,8 +614,8 @@ Partial Public Class frmMain
 					Select Case cboConnectionMethod.SelectedIndex
 						Case 0, 1, 2, 3
 							clsMC.Open_USB_Device_By_Index(cboConnectionMethod.SelectedIndex)
-					Case 4
- clsMC.Open_USB_Device_By_Description(CStr(cboConnectionMethod.SelectedItem))
+						Case 4
+							clsMC.Open_USB_Device_By_Description(CStr(cboConnectionMethod.SelectedItem))
 					End Select
 					' The log line is added after the open call, so the PASS or FAIL below pads
 					' this new entry.
@@ -632,7 +632,7 @@ Partial Public Class frmMain
 					End If
 
 					'Reset.
-         clsMC.Reset_USB_Device()
+					clsMC.Reset_USB_Device()
 					UpdateStatusListBox(0, "Reset")
 					If clsMC.FT_Status = FTD2XX_NET.FTDI.FT_STATUS.FT_OK Then
 						UpdateStatusListBox(1, "PASS")
@@ -690,7 +690,7 @@ Partial Public Class frmMain
 					' SelectedItem is Nothing when no entry is selected, which throws here and is
 					' reported by the handler below.
 					strItem = lstStatus.SelectedItem.ToString
-     intPad = 87
+					intPad = 87
 					' Writes the selected item's text back into the last entry, so this relies on
 					' mode 0 having just selected the last item. Example: "Connect" is 7
 					' characters, padded with 80 dots to 87, then "PASS" appended. Text already 87
